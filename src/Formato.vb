@@ -52,8 +52,9 @@ Public Class Formato
     End Function
 
     Private Function deleteSpaces(ByVal text As String) As String
-        text = text.Replace("\n", " ")
-        text = text.Replace("\t", " ")
+        text = text.Replace(vbCr, " ")
+        text = text.Replace(vbLf, " ")
+        text = text.Replace(vbTab, " ")
         Return text
     End Function
 

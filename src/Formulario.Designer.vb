@@ -38,6 +38,9 @@ Partial Class Formulario
         Me.tex_folderPath = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.tool_New = New System.Windows.Forms.ToolStripMenuItem
+        Me.tool_Close = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.tool_About = New System.Windows.Forms.ToolStripMenuItem
         Me.tool_Help = New System.Windows.Forms.ToolStripMenuItem
@@ -228,12 +231,33 @@ Partial Class Formulario
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem3})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(954, 24)
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tool_New, Me.tool_Close})
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(37, 20)
+        Me.ToolStripMenuItem1.Text = "File"
+        '
+        'tool_New
+        '
+        Me.tool_New.Image = My.Resources.Resources.new_document
+        Me.tool_New.Name = "tool_New"
+        Me.tool_New.Size = New System.Drawing.Size(103, 22)
+        Me.tool_New.Text = "New"
+        '
+        'tool_Close
+        '
+        Me.tool_Close.Image = My.Resources.Resources._exit
+        Me.tool_Close.Name = "tool_Close"
+        Me.tool_Close.Size = New System.Drawing.Size(103, 22)
+        Me.tool_Close.Text = "Close"
         '
         'ToolStripMenuItem3
         '
@@ -622,6 +646,9 @@ Partial Class Formulario
     Friend WithEvents tex_folderPath As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tool_New As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tool_Close As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tool_About As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tool_Help As System.Windows.Forms.ToolStripMenuItem

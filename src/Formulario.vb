@@ -154,7 +154,7 @@ Public Class Formulario
         End If
     End Sub
 
-    Private Sub tool_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tool_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tool_Close.Click
         Me.Close()
     End Sub
 
@@ -171,7 +171,7 @@ Public Class Formulario
         MessageBox.Show(creators, "Authors", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub tool_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tool_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tool_New.Click
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         DataGridView1.DataSource = Nothing

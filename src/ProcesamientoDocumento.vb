@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Text
 
 ''' <summary>
-''' Counts and lists accumulate across calls, and nothing here clears them, so each further call
-''' adds to the earlier totals and entries.
+''' Counts and lists accumulate across calls, so each further call adds to the earlier totals and
+''' entries; the corpus list is rebuilt from the counts of all the folders read.
 ''' </summary>
 Public Class ProcesamientoDocumento
 
@@ -49,15 +49,18 @@ Public Class ProcesamientoDocumento
         Dim reader As StreamReader = New StreamReader(filePath, Encoding.Default)
         Dim aLine, words() As String
         Dim aPar As Par
+        Dim newPars As New List(Of Par)
         aLine = reader.ReadLine()
         While aLine IsNot Nothing
             ' Each line is expected as "word frequency". A line with fewer than two fields throws,
             ' and CDbl parses with the current culture.
             words = aLine.Split(New Char() {" "c})
             aPar = New Par(words(0), CDbl(words(1)))
-            frequencyByLexicaList.Add(aPar)
+            newPars.Add(aPar)
             aLine = reader.ReadLine()
         End While
+        ' Lines are added only once the whole file has been read, so a malformed file adds none.
+        frequencyByLexicaList.AddRange(newPars)
         reader.Close()
         reader.Dispose()
 
@@ -65,6 +68,7 @@ Public Class ProcesamientoDocumento
     End Function
 
     Private Sub orderFrequency()
+        frequencyByCorpusList.Clear()
         For Each item In wordList
             Dim aPar As New Par(item.Key, item.Value)
             frequencyByCorpusList.Add(aPar)
@@ -135,13 +139,11 @@ Public Class ProcesamientoDocumento
     End Function
 
     Public Function getTotalWordsLexica() As Integer
-        Dim total As Integer = 0
+        Dim total As Double = 0
         For Each word In frequencyByLexicaList
-            ' CInt rounds the running total at each step, using banker's rounding. Frequencies 0.5
-            ' and 0.5 therefore sum to 0, not 1.
-            total = CInt(total + word.Frequency)
+            total = total + word.Frequency
         Next
-        Return total
+        Return CInt(total)
     End Function
 
     Public Function getDocuments(word As String) As Integer
