@@ -58,7 +58,7 @@ Public MustInherit Class FormDriver
     End Function
 
     ''' <summary>A corpus of two .txt documents (8 words: casa 5, la 2, perro 1) and one other file.</summary>
-    Protected Function ChooseCorpus() As String
+    Protected Sub ChooseCorpus()
         Dim corpus As String = Path.Combine(folder, "corpus")
         WriteFile("corpus/a.txt", "La casa, la CASA.")
         WriteFile("corpus/b.txt", "casa perro casa casa")
@@ -66,43 +66,47 @@ Public MustInherit Class FormDriver
         form.tex_folderPath.Text = corpus
         SetField("folderPath", corpus)
         Dim objProcesamiento As ProcesamientoDocumento = Field("objProcesamiento")
-        SetField("frequencyListCorpus", objProcesamiento.getListFrequencyCorpus(corpus))
-        SetField("totalWordsCorpus", objProcesamiento.getTotalWordsCorpus())
+        Dim frequencyListCorpus As List(Of Par) = objProcesamiento.getListFrequencyCorpus(corpus)
+        Dim totalWordsCorpus As Integer = objProcesamiento.getTotalWordsCorpus()
+        SetField("frequencyListCorpus", frequencyListCorpus)
+        SetField("totalWordsCorpus", totalWordsCorpus)
         form.btn_procesar1.Enabled = True
-        form.tex_nroPalabrasCorpus.Text = Field("frequencyListCorpus").Count
-        form.tex_nroTotalPalabrasCorpus.Text = Field("totalWordsCorpus")
+        form.tex_nroPalabrasCorpus.Text = frequencyListCorpus.Count
+        form.tex_nroTotalPalabrasCorpus.Text = totalWordsCorpus
         form.tex_documentosLeidos.Text = objProcesamiento.getReadDocuments()
         form.tex_documentosOmitidos.Text = objProcesamiento.getOmittedDocuments()
-        Return corpus
-    End Function
+    End Sub
 
     ''' <summary>The lexicon casa 1, la 8, perro 1 unless other lines are given.</summary>
     Protected Function ChooseLexicon(Optional lines As String = "casa 1" & vbLf & "la 8" & vbLf & "perro 1" & vbLf) As List(Of String)
         Dim filePath As String = WriteFile("lexicon.txt", lines)
         form.tex_filePath.Text = filePath
+        Dim objProcesamiento As ProcesamientoDocumento = Field("objProcesamiento")
         Return CloseMessageBoxes(
             Sub()
+                Dim frequencyListLexica As List(Of Par)
                 Try
-                    SetField("frequencyListLexica", Field("objProcesamiento").getListFrequencyLexica(filePath))
+                    frequencyListLexica = objProcesamiento.getListFrequencyLexica(filePath)
                 Catch ex As Exception
                     MessageBox.Show("Error opennig file " & filePath & vbNewLine _
                         & "the format is incorrect, " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return
                 End Try
-                SetField("totalWordsLexica", Field("objProcesamiento").getTotalWordsLexica)
+                Dim totalWordsLexica As Integer = objProcesamiento.getTotalWordsLexica
+                SetField("frequencyListLexica", frequencyListLexica)
+                SetField("totalWordsLexica", totalWordsLexica)
                 form.btn_procesar2.Enabled = True
-                form.tex_nroPalabrasLexica.Text = Field("frequencyListLexica").Count
-                form.tex_nroTotalPalabrasLexica.Text = Field("totalWordsLexica")
+                form.tex_nroPalabrasLexica.Text = frequencyListLexica.Count
+                form.tex_nroTotalPalabrasLexica.Text = totalWordsLexica
             End Sub)
     End Function
 
-    Protected Function ChooseOutput() As String
+    Protected Sub ChooseOutput()
         Dim outputFileName As String = WriteFile("results.txt", "")
         SetField("outputFileName", outputFileName)
         form.tex_ouputFilePath.Text = outputFileName
         form.btn_procesar3.Enabled = True
         form.btn_Save.Enabled = True
-        Return outputFileName
-    End Function
+    End Sub
 
 End Class
