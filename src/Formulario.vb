@@ -1,7 +1,7 @@
 Public Class Formulario
     'atributos
     Dim folderPath As String
-    Dim frequencyListCorpus As List(Of Par)
+    Dim frequencyListCorpus As New List(Of Par)
     Dim frequencyListLexica As New List(Of Par)
     Dim frequencyListResult As New List(Of Triple)
     Dim totalWordsCorpus, totalWordsLexica As Integer
@@ -126,7 +126,9 @@ Public Class Formulario
 
     Private Sub btn_procesar3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_procesar3.Click
         If tex_valorK.Text <> "" Then
-            k_value = tex_valorK.Text
+            ' Val reads the dot that the key filter lets through as the decimal point and stops at
+            ' the first character that cannot continue the number, so "." gives 0 and "1.5.2" 1.5.
+            k_value = Val(tex_valorK.Text)
             ' A K below 1 is replaced by 1 in both the text box and the field before either mode
             ' runs.
             If k_value < 1 Then

@@ -50,19 +50,23 @@ Public Class ProcesamientoDocumento
         Dim aLine, words() As String
         Dim aPar As Par
         Dim newPars As New List(Of Par)
-        aLine = reader.ReadLine()
-        While aLine IsNot Nothing
-            ' Each line is expected as "word frequency". A line with fewer than two fields throws,
-            ' and CDbl parses with the current culture.
-            words = aLine.Split(New Char() {" "c})
-            aPar = New Par(words(0), CDbl(words(1)))
-            newPars.Add(aPar)
+        Try
             aLine = reader.ReadLine()
-        End While
-        ' Lines are added only once the whole file has been read, so a malformed file adds none.
-        frequencyByLexicaList.AddRange(newPars)
-        reader.Close()
-        reader.Dispose()
+            While aLine IsNot Nothing
+                ' Each line is expected as "word frequency". A line with fewer than two fields
+                ' throws, and CDbl parses with the current culture.
+                words = aLine.Split(New Char() {" "c})
+                aPar = New Par(words(0), CDbl(words(1)))
+                newPars.Add(aPar)
+                aLine = reader.ReadLine()
+            End While
+            ' Lines are added only once the whole file has been read, so a malformed file adds
+            ' none. The reader is closed either way.
+            frequencyByLexicaList.AddRange(newPars)
+        Finally
+            reader.Close()
+            reader.Dispose()
+        End Try
 
         Return frequencyByLexicaList
     End Function

@@ -60,6 +60,10 @@ Public Class WindowTests
 
     <Fact>
     Public Sub ModeCKeepsWordsAboveKTimesTheLexicon()
+        ChooseOutput()
+        form.tex_valorK.Text = "2"
+        form.btn_procesar3.PerformClick()
+        Assert.Equal("0", form.tex_nroPalabrasResultado.Text)
         Assert.Empty(RunResults("2"))
         Assert.True(form.btn_Save.Enabled)
         Assert.Equal({"casa 0.625 2"}, Rows(form.DataGridView3))
@@ -81,6 +85,12 @@ Public Class WindowTests
         Assert.Equal({"Information"}, CloseMessageBoxes(AddressOf form.btn_procesar3.PerformClick))
         Assert.Equal("1", form.tex_valorK.Text)
         Assert.Equal({"casa 0.625 2", "perro 0.125 1"}, Rows(form.DataGridView3))
+        form.tex_valorK.Text = "."
+        Assert.Equal({"Information"}, CloseMessageBoxes(AddressOf form.btn_procesar3.PerformClick))
+        Assert.Equal("1", form.tex_valorK.Text)
+        form.tex_valorK.Text = "2.5.1"
+        form.btn_procesar3.PerformClick()
+        Assert.Equal({"casa 0.625 2"}, Rows(form.DataGridView3))
     End Sub
 
     <Fact>
