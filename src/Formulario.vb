@@ -195,6 +195,8 @@ Public Class Formulario
         tex_nroPalabrasResultado.Text = ""
         tex_documentosLeidos.Text = ""
         tex_documentosOmitidos.Text = ""
+        frequencyListCorpus = New List(Of Par)
+        frequencyListLexica = New List(Of Par)
         objProcesamiento = New ProcesamientoDocumento()
     End Sub
 

@@ -25,6 +25,17 @@ Public Class FileMenuTests
         Assert.False(form.btn_procesar1.Enabled Or form.btn_procesar2.Enabled Or form.btn_procesar3.Enabled Or form.btn_Save.Enabled)
         ChooseCorpus()
         Assert.Equal("8", form.tex_nroTotalPalabrasCorpus.Text)
+        ChooseOutput()
+        form.tex_valorK.Text = "2"
+        form.btn_procesar3.PerformClick()
+        Assert.Equal("0", form.tex_nroPalabrasResultado.Text)
+
+        form.tool_New.PerformClick()
+        ChooseLexicon()
+        ChooseOutput()
+        form.tex_valorK.Text = "2"
+        form.btn_procesar3.PerformClick()
+        Assert.Equal("0", form.tex_nroPalabrasResultado.Text)
     End Sub
 
     <Fact>
