@@ -197,6 +197,7 @@ Public Class Formulario
         tex_documentosOmitidos.Text = ""
         frequencyListCorpus = New List(Of Par)
         frequencyListLexica = New List(Of Par)
+        frequencyListResult = New List(Of Triple)
         objProcesamiento = New ProcesamientoDocumento()
     End Sub
 
