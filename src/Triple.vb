@@ -52,17 +52,12 @@ Public Class Triple
     ''' <remarks></remarks>
     Public Property Documents() As Integer
         Get
-            ' Both the constructor and the setter store only Integers, so CInt just unboxes the
-            ' stored value.
-            Return CInt(_documents)
+            Return _documents
         End Get
         Set(ByVal value As Integer)
             _documents = value
         End Set
     End Property
-    ''' <summary>
-    ''' Declared as Object, so each Integer assigned here is boxed.
-    ''' </summary>
-    Private _documents As Object
+    Private _documents As Integer
 
 End Class
