@@ -87,8 +87,7 @@ Public Class ProcesamientoDocumento
 
     Private Function fileToArrayList(ByVal filePath As String) As ArrayList
         Dim text As String = My.Computer.FileSystem.ReadAllText(filePath, System.Text.Encoding.GetEncoding(1252))
-        Dim cleanTextArrayList As ArrayList = cleanText(text)
-        Return cleanTextArrayList
+        Return cleanText(text)
     End Function
 
     Private Function cleanText(ByVal text As String) As ArrayList
@@ -171,7 +170,7 @@ Public Class ProcesamientoDocumento
         Dim nro As Integer = 0
         For Each document In frequencyByDocumentList
             If (document.getList().ContainsKey(word)) Then
-                tf = CDbl(document.getList()(word)) / CDbl(document.getNumbersWords())
+                tf = document.getList()(word) / document.getNumbersWords()
                 If (tf > (k * lexica)) Then
                     c = c + tf
                     nro = nro + 1
